@@ -32,6 +32,14 @@ Public Class Form1Tests
         Return Find("lblAnswer" & row).Text
     End Function
 
+    ' Checks that the row's answer reads "R) <words> B" and returns B.
+    Private Function AnswerBase(row As Integer, words As String) As Integer
+        Dim prefix = row & ") " & words & " "
+        Dim base = CInt(Answer(row).Substring(prefix.Length))
+        Assert.Equal(prefix & base, Answer(row))
+        Return base
+    End Function
+
     ' As a user's click: raises the label's Click event, so every handler wired to it runs.
     Private Sub Click(name As String)
         GetType(Control).GetMethod("OnClick", Hidden).Invoke(Find(name), {EventArgs.Empty})
@@ -52,7 +60,7 @@ Public Class Form1Tests
     End Function
 
     Private Shared Function Divisors(number As Integer) As Integer
-        Return Enumerable.Range(2, Math.Max(number - 2, 0)).Count(Function(d) number Mod d = 0)
+        Return Enumerable.Range(2, number - 2).Count(Function(d) number Mod d = 0)
     End Function
 
     <Fact>
@@ -73,8 +81,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub MultiplesShareOneBase()
         Dim numbers = DrawRow("Multiples", 1)
-        Dim base = CInt(Answer(1).Substring(16))
-        Assert.Equal("1) Multiples of " & base, Answer(1))
+        Dim base = AnswerBase(1, "Multiples of")
         Assert.InRange(base, 2, 11)
         Assert.All(numbers, Sub(n) Assert.Contains(n, Enumerable.Range(2, 10).Select(Function(k) k * base)))
     End Sub
@@ -82,8 +89,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub FactorsDivideABaseWithFiveDivisors()
         Dim numbers = DrawRow("Factors", 2)
-        Dim base = CInt(Answer(2).Substring(14))
-        Assert.Equal("2) Factors of " & base, Answer(2))
+        Dim base = AnswerBase(2, "Factors of")
         Assert.InRange(base, 2, 41)
         Assert.True(Divisors(base) >= 5)
         Assert.All(numbers, Sub(n) Assert.Equal(0, base Mod n))
@@ -135,7 +141,7 @@ Public Class Form1Tests
             ' A kept Multiples base, 2 to 11, never has five divisors; a new Factors base always has.
             CType(Find("rbnFactors"), RadioButton).Checked = True
             Click("lbl" & row & "a")
-            Assert.True(Divisors(CInt(Answer(row).Substring(14))) >= 5)
+            Assert.True(Divisors(AnswerBase(row, "Factors of")) >= 5)
         Next
     End Sub
 
