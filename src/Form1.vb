@@ -38,9 +38,10 @@ startquestion:
             If sender.tag = y Then
                 'This section and the next identifies which type of question you will be given, and then creates a random number and generates an answer.
                 If rbnMultiples.Checked Then
-                    If RandomNumberForQuestion(RowNumber) = 0 Then
+                    If RandomNumberForQuestion(RowNumber) = 0 Or RandomNumberForQuestion(RowNumber) > 11 Then
                         ' The base is 2 to 11 and is kept for the row, so every tile in it shows a
-                        ' multiple of the same number.
+                        ' multiple of the same number. A base above 11 was kept from Factors and is
+                        ' drawn again.
                         RandomNumberForQuestion(RowNumber) = Int((10 * Rnd()) + 2)
 
                     End If
@@ -50,7 +51,9 @@ startquestion:
                     Answer = "Multiples of " & Format(RandomNumberForQuestion(RowNumber))
                 End If
                 If rbnFactors.Checked Then
-                    If RandomNumberForQuestion(RowNumber) = 0 Then
+                    ' A base below 12 is none yet or one kept from Multiples, which has too few
+                    ' factors for the row, so a new one is drawn.
+                    If RandomNumberForQuestion(RowNumber) < 12 Then
                         ' Redraws from 2 to 40*Level+1 until the number has at least five divisors
                         ' between 2 and itself less one. 24 passes with 2, 3, 4, 6, 8 and 12,
                         ' while 12 fails with four. With 1 and the number itself that makes at

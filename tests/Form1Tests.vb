@@ -45,9 +45,13 @@ Public Class Form1Tests
         GetType(Control).GetMethod("OnClick", Hidden).Invoke(Find(name), {EventArgs.Empty})
     End Sub
 
+    Private Sub Choose(type As String)
+        CType(Find("rbn" & type), RadioButton).Checked = True
+    End Sub
+
     ' Clicks the five tiles of a row for the question type and returns the numbers they show.
     Private Function DrawRow(type As String, row As Integer) As Integer()
-        CType(Find("rbn" & type), RadioButton).Checked = True
+        Choose(type)
         Dim numbers As New List(Of Integer)
         For Each column In "abcde"
             Dim tile = Find("lbl" & row & column)
@@ -84,6 +88,12 @@ Public Class Form1Tests
         Dim base = AnswerBase(1, "Multiples of")
         Assert.InRange(base, 2, 11)
         Assert.All(numbers, Sub(n) Assert.Contains(n, Enumerable.Range(2, 10).Select(Function(k) k * base)))
+        ' A row part-filled with Factors gets a new base when it goes on with Multiples.
+        Choose("Factors")
+        Click("lbl2a")
+        Choose("Multiples")
+        Click("lbl2b")
+        Assert.InRange(AnswerBase(2, "Multiples of"), 2, 11)
     End Sub
 
     <Fact>
@@ -93,6 +103,13 @@ Public Class Form1Tests
         Assert.InRange(base, 2, 41)
         Assert.True(Divisors(base) >= 5)
         Assert.All(numbers, Sub(n) Assert.Equal(0, base Mod n))
+        ' A row part-filled with Multiples gets a new base when it goes on with Factors, as its
+        ' base of 2 to 11 has too few factors to fill the row.
+        Choose("Multiples")
+        Click("lbl1a")
+        Choose("Factors")
+        Click("lbl1b")
+        Assert.True(Divisors(AnswerBase(1, "Factors of")) >= 5)
     End Sub
 
     <Fact>
@@ -139,7 +156,7 @@ Public Class Form1Tests
             Next
             Assert.Equal("", Answer(row))
             ' A kept Multiples base, 2 to 11, never has five divisors; a new Factors base always has.
-            CType(Find("rbnFactors"), RadioButton).Checked = True
+            Choose("Factors")
             Click("lbl" & row & "a")
             Assert.True(Divisors(AnswerBase(row, "Factors of")) >= 5)
         Next
