@@ -77,7 +77,7 @@ startfactor:
                     ' itself can both appear.
                     IsItAFactor = Int(RandomNumberForQuestion(RowNumber) * Rnd() + 1)
                     If Int(RandomNumberForQuestion(RowNumber) / IsItAFactor) <> RandomNumberForQuestion(RowNumber) / IsItAFactor Then GoTo startfactor
-                    sender.text = Val(IsItAFactor)
+                    sender.text = IsItAFactor
                     Answer = "Factors of " & Format(RandomNumberForQuestion(RowNumber))
                 End If
 
@@ -85,13 +85,13 @@ startfactor:
 startprime:
                     ' Candidates run from 2 to 50*Level+1. 2 passes because the trial loop below
                     ' is empty for it.
-                    IsItAPrime = Format(Int(50 * Level * Rnd() + 2))
+                    IsItAPrime = Int(50 * Level * Rnd() + 2)
                     For x = 2 To IsItAPrime - 1
                         If Int(IsItAPrime / x) = IsItAPrime / x Then
                             GoTo startprime
                         End If
                     Next
-                    sender.text = Val(IsItAPrime)
+                    sender.text = IsItAPrime
                     Answer = "Prime numbers"
                 End If
                 If rbnSquares.Checked Then
@@ -100,7 +100,7 @@ startprime:
                     Answer = "Square numbers"
                 End If
                 If rbnTriangles.Checked Then
-                    TriangleBaseNumber = Format(Int(10 * Level * Rnd() + 2))
+                    TriangleBaseNumber = Int(10 * Level * Rnd() + 2)
                     ' n*(n-1)/2 for n from 2 to 10*Level+1 gives the triangle numbers 1 to 55 at
                     ' level 1.
                     sender.text = Format(TriangleBaseNumber * (TriangleBaseNumber - 1) / 2)
